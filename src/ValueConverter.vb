@@ -1,0 +1,2 @@
+Public Class ValueConverter
+End Class
